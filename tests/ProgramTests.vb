@@ -1,4 +1,4 @@
-Public Class Module1Tests
+Public Class ProgramTests
 
     <Fact>
     Public Sub isurl_takes_only_comic_pages()
@@ -16,6 +16,24 @@ Public Class Module1Tests
         Assert.Equal(2US, wmodle)
         Assert.Equal("http://pic.qq.com/c/4000x7000/8.jpg", url)
         Assert.False(geturl("<p>no picture</p>"))
+    End Sub
+
+    <Fact>
+    Public Sub preview_loads_the_picture_of_each_mode()
+        Dim forms = Global.腾讯图片下载器.My.Forms
+        wmodle = 1
+        url = "http://pic.qq.com/c/7/"
+        forms.PicView.Show()
+        Windows.Forms.Application.DoEvents()
+        Assert.False(forms.Form1.Enabled)
+        Assert.Equal("http://pic.qq.com/c/7/01.jpg", forms.PicView.PictureBox1.ImageLocation)
+        forms.PicView.Close()
+        wmodle = 2
+        url = "http://pic.qq.com/c/4000x7000/8.jpg"
+        forms.PicView.Show()
+        Windows.Forms.Application.DoEvents()
+        Assert.Equal("http://pic.qq.com/c/1800x1900/8.jpg", forms.PicView.PictureBox1.ImageLocation)
+        forms.PicView.Close()
     End Sub
 
 End Class
