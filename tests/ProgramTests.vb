@@ -36,4 +36,24 @@ Public Class ProgramTests
         forms.PicView.Close()
     End Sub
 
+    <Fact>
+    Public Sub download_saves_the_pictures_of_each_mode()
+        Dim site As String = IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "../../../../stubs/site/")
+        Dim server As New Threading.Thread(Sub() comicsite.Site.Main({site, "18081"}))
+        server.IsBackground = True
+        server.Start()
+        Threading.Thread.Sleep(1000)
+        Net.WebRequest.DefaultWebProxy = New Net.WebProxy("http://127.0.0.1:18081")
+        For Each page In {({"1", "comic/1/", "01.jpg 02.jpg 03.jpg"}), ({"2", "comic/4000x7000/", "2.jpg"})}
+            Dim folder As String = IO.Directory.CreateDirectory(IO.Path.Combine(IO.Path.GetTempPath(), IO.Path.GetRandomFileName())).FullName
+            Assert.True(geturl(New Net.WebClient().DownloadString("http://comic.qq.com/a/20260101/" & page(0) & ".htm")))
+            Dim names() As String = Split(page(2))
+            Assert.Equal(names.Length, download(folder))
+            Assert.Equal(names, IO.Directory.GetFiles(folder).Select(AddressOf IO.Path.GetFileName).OrderBy(Function(n) n))
+            For Each name In names
+                Assert.Equal(IO.File.ReadAllBytes(site & "pic.qq.com/" & page(1) & name), IO.File.ReadAllBytes(IO.Path.Combine(folder, name)))
+            Next
+        Next
+    End Sub
+
 End Class
