@@ -1,6 +1,6 @@
 Module Module1
     Public url As String
-    Public wmodle As UShort
+    Public mode As UShort
 
 
     ''' <summary>
@@ -22,12 +22,12 @@ Module Module1
         Dim i As Integer = InStr(html, "4000x7000")
         Dim j As Integer
         If i > 0 Then
-            wmodle = 2
+            mode = 2
             j = InStr(i, html, """")
         Else
             i = InStr(html, "01.jpg""")
             If i = 0 Then Return False
-            wmodle = 1
+            mode = 1
             j = i
         End If
         i = InStrRev(html, """", i) + 1
@@ -40,7 +40,7 @@ Module Module1
     ''' </summary>
     Public Function download(ByVal path As String) As Integer
         Dim web As New System.Net.WebClient
-        If wmodle = 2 Then
+        If mode = 2 Then
             IO.File.WriteAllBytes(IO.Path.Combine(path, Mid(url, InStrRev(url, "/") + 1)), web.DownloadData(url))
             Return 1
         End If

@@ -17,7 +17,7 @@ Public Class PicView
         Dim longlong As String
 
         ' Mode 1 appends the file name to url; other modes swap its size segment.
-        If wmodle = 1 Then
+        If mode = 1 Then
             longlong = url & "01.jpg"
             PictureBox1.LoadAsync(longlong)
         Else

@@ -10,10 +10,10 @@ Public Class ProgramTests
     <Fact>
     Public Sub geturl_finds_the_picture_address_and_mode()
         Assert.True(geturl("<p><img src=""http://pic.qq.com/c/7/01.jpg""></p>"))
-        Assert.Equal(1US, wmodle)
+        Assert.Equal(1US, mode)
         Assert.Equal("http://pic.qq.com/c/7/", url)
         Assert.True(geturl("<img src=""http://pic.qq.com/c/4000x7000/8.jpg""><img src=""http://pic.qq.com/c/9/01.jpg"">"))
-        Assert.Equal(2US, wmodle)
+        Assert.Equal(2US, mode)
         Assert.Equal("http://pic.qq.com/c/4000x7000/8.jpg", url)
         Assert.False(geturl("<p>no picture</p>"))
     End Sub
@@ -21,14 +21,14 @@ Public Class ProgramTests
     <Fact>
     Public Sub preview_loads_the_picture_of_each_mode()
         Dim forms = Global.腾讯图片下载器.My.Forms
-        wmodle = 1
+        mode = 1
         url = "http://pic.qq.com/c/7/"
         forms.PicView.Show()
         Windows.Forms.Application.DoEvents()
         Assert.False(forms.Form1.Enabled)
         Assert.Equal("http://pic.qq.com/c/7/01.jpg", forms.PicView.PictureBox1.ImageLocation)
         forms.PicView.Close()
-        wmodle = 2
+        mode = 2
         url = "http://pic.qq.com/c/4000x7000/8.jpg"
         forms.PicView.Show()
         Windows.Forms.Application.DoEvents()
