@@ -14,15 +14,11 @@ Public Class PicView
         ' Main form stays disabled until a click on the picture re-enables it.
         Form1.Enabled = False
 
-        Dim longlong As String
-
         ' Mode 1 appends the file name to url; other modes swap its size segment.
         If mode = 1 Then
-            longlong = url & "01.jpg"
-            PictureBox1.LoadAsync(longlong)
+            PictureBox1.LoadAsync(url & "01.jpg")
         Else
-            longlong = Replace(url, "4000x7000", "1800x1900")
-            PictureBox1.LoadAsync(longlong)
+            PictureBox1.LoadAsync(Replace(url, "4000x7000", "1800x1900"))
         End If
 
 
